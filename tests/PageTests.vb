@@ -1,8 +1,10 @@
 Imports System.Reflection
 
+' Windows Forms under Mono wants one UI thread, so xunit runs these tests one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
-''' Each test opens a page as the start does and raises the form's own events on it. The tests
-''' sit in one class so that xunit runs them one at a time.
+''' Each test opens a page as the start does and raises the form's own events on it.
 ''' </summary>
 Public Class PageTests
     Private Shared Sub Raise(ByVal target As Control, ByVal handler As String, ByVal e As EventArgs)
