@@ -9,6 +9,8 @@ Public Class bsodPage
         If isPreview = False Then
             'Close if the Escape key is pressed
             If e.KeyCode = Keys.Escape Then
+                'Show the cursor again, hidden on load in full mode
+                System.Windows.Forms.Cursor.Show()
                 Me.Close()
             Else
                 'Otherwise, just beep
