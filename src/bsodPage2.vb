@@ -5,7 +5,7 @@ Public Class bsodPage2
     ''' </summary>
     Public isPreview As Boolean = True
 
-    Private Sub bsodPage_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub bsodPage2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If isPreview = False Then
             'Close if the Escape key is pressed
             If e.KeyCode = Keys.Escape Then
@@ -21,7 +21,7 @@ Public Class bsodPage2
         End If
     End Sub
 
-    Private Sub bsodPage_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub bsodPage2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         'Start the timer
         Timer1.Start()
         ' TopMost is already set by the designer, so even a preview stays on top.
@@ -33,7 +33,7 @@ Public Class bsodPage2
         End If
     End Sub
 
-    Private Sub bsodPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub bsodPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
         If isPreview = True Then
             Me.Close()
         End If
